@@ -5,9 +5,9 @@ Public Class dlgSOR
     'this sub does the math calc for when an SoR pops up
     Sub shadenumcalc()
         numx = txtdays.Text
-        ' Days 1, 9, 17 and so on give 0, meaning the event is today. For day 5, (5 - 1) Mod 8 =
-        ' 4, so it comes in 8 - 4 = 4 days.
-        numy = (numx - 1) Mod 8
+        ' Days 1, 9, 17 and so on give 0, meaning the event is today. For day 5, (5 + 7) Mod 8 =
+        ' 4, so it comes in 8 - 4 = 4 days; day 0 gives 7, so it comes in 1 day.
+        numy = (numx + 7) Mod 8
         If numy > 0 Then
             numy = 8 - numy
             MsgBox("Next SoR is in " & numy & " Days", MsgBoxStyle.Information, "Informations")
