@@ -25,6 +25,10 @@ Public Class dlgSOR
             MsgBox("Input is not numeric. Please input numbers only", MsgBoxStyle.Critical, "warning")
             'this sets the text box back to default after the error mesage is cleared.
             txtdays.Text = "0"
+        ElseIf CDbl(txtdays.Text) < 0 Or CDbl(txtdays.Text) > UInt16.MaxValue Then
+            'numx is a UInt16, so a number below 0 or above 65535 would error out as well.
+            MsgBox("Input is out of range. Please input a number from 0 to 65535", MsgBoxStyle.Critical, "warning")
+            txtdays.Text = "0"
         End If
     End Sub
 

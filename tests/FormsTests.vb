@@ -115,12 +115,15 @@ Public Class FormsTests
         Assert.False(dialog.Visible)
     End Sub
 
-    <Fact>
-    Public Sub NonNumericDaysWarnAndSetTheBoxBackToZero()
+    <Theory>
+    <InlineData("abc", "warning|Input is not numeric. Please input numbers only")>
+    <InlineData("70000", "warning|Input is out of range. Please input a number from 0 to 65535")>
+    Public Sub UnusableDaysWarnAndSetTheBoxBackToZero(days As String, expected As String)
         main.mnuSORCalc.PerformClick()
         Dim dialog = Global.OblivionSkillDiary.My.Forms.dlgSOR
-        Assert.Equal({"warning|Input is not numeric. Please input numbers only"}, BoxesShownBy(Sub() dialog.txtdays.Text = "abc"))
+        Assert.Equal({expected}, BoxesShownBy(Sub() dialog.txtdays.Text = days))
         Assert.Equal("0", dialog.txtdays.Text)
+        Assert.Equal({"Informations|Next SoR is in 1 Days"}, BoxesShownBy(AddressOf dialog.cmdnumcalc.PerformClick))
         dialog.Close()
     End Sub
 
