@@ -404,7 +404,7 @@ Public Class FrmMain
     ''' Clears only the attribute counts; level progress and nummaj keep their values.
     ''' </summary>
     Private Sub ResetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetToolStripMenuItem.Click
-        resetideas()
+        resetattributes()
     End Sub
 
     ''' <summary>
@@ -412,7 +412,7 @@ Public Class FrmMain
     ''' +1. It leaves the level progress bar alone, so callers starting a new level must clear that
     ''' themselves.
     ''' </summary>
-    Sub resetideas()
+    Sub resetattributes()
         strnum = 0
         intnum = 0
         wilnum = 0
@@ -486,11 +486,11 @@ Public Class FrmMain
                 lbllvlprogress.Text = "100%"
         End Select
         ' The eleventh click matches no case above and starts a new level: counters, attribute
-        ' display and bar all go back to their starting values. resetideas does not touch the bar,
+        ' display and bar all go back to their starting values. resetattributes does not touch the bar,
         ' so it is cleared here.
         If nummaj > 10 Then
             nummaj = 0
-            resetideas()
+            resetattributes()
             barlvlprog.Value = 0
             lbllvlprogress.Text = "0%"
         End If
