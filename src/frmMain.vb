@@ -11,7 +11,7 @@ Public Class FrmMain
     ''' Count labels start at 0, the Integer being converted to the text "0"; the bonus labels keep
     ''' their designer text of +1 until a first increase.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblagicout.Text = 0
         lblstrcout.Text = 0
         lblendcout.Text = 0
